@@ -280,10 +280,10 @@ Partial Class Form1
         Me.Lout1.ForeColor = System.Drawing.Color.Magenta
         Me.Lout1.Location = New System.Drawing.Point(195, 160)
         Me.Lout1.Margin = New System.Windows.Forms.Padding(0)
-        Me.Lout1.MaximumSize = New System.Drawing.Size(217, 21)
-        Me.Lout1.MinimumSize = New System.Drawing.Size(217, 21)
+        Me.Lout1.MaximumSize = New System.Drawing.Size(217, 23)
+        Me.Lout1.MinimumSize = New System.Drawing.Size(217, 23)
         Me.Lout1.Name = "Lout1"
-        Me.Lout1.Size = New System.Drawing.Size(217, 21)
+        Me.Lout1.Size = New System.Drawing.Size(217, 23)
         Me.Lout1.TabIndex = 11
         Me.Lout1.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
         '
@@ -600,10 +600,10 @@ Partial Class Form1
         Me.Lout2.ForeColor = System.Drawing.Color.Magenta
         Me.Lout2.Location = New System.Drawing.Point(540, 125)
         Me.Lout2.Margin = New System.Windows.Forms.Padding(0)
-        Me.Lout2.MaximumSize = New System.Drawing.Size(231, 21)
-        Me.Lout2.MinimumSize = New System.Drawing.Size(231, 21)
+        Me.Lout2.MaximumSize = New System.Drawing.Size(231, 23)
+        Me.Lout2.MinimumSize = New System.Drawing.Size(231, 23)
         Me.Lout2.Name = "Lout2"
-        Me.Lout2.Size = New System.Drawing.Size(231, 21)
+        Me.Lout2.Size = New System.Drawing.Size(231, 23)
         Me.Lout2.TabIndex = 27
         Me.Lout2.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
         '
@@ -682,10 +682,10 @@ Partial Class Form1
         Me.Ohmout.ForeColor = System.Drawing.Color.Magenta
         Me.Ohmout.Location = New System.Drawing.Point(720, 235)
         Me.Ohmout.Margin = New System.Windows.Forms.Padding(0)
-        Me.Ohmout.MaximumSize = New System.Drawing.Size(105, 21)
-        Me.Ohmout.MinimumSize = New System.Drawing.Size(105, 21)
+        Me.Ohmout.MaximumSize = New System.Drawing.Size(105, 23)
+        Me.Ohmout.MinimumSize = New System.Drawing.Size(105, 23)
         Me.Ohmout.Name = "Ohmout"
-        Me.Ohmout.Size = New System.Drawing.Size(105, 21)
+        Me.Ohmout.Size = New System.Drawing.Size(105, 23)
         Me.Ohmout.TabIndex = 32
         Me.Ohmout.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
         '
@@ -764,10 +764,10 @@ Partial Class Form1
         Me.Lout3.ForeColor = System.Drawing.Color.Magenta
         Me.Lout3.Location = New System.Drawing.Point(715, 308)
         Me.Lout3.Margin = New System.Windows.Forms.Padding(0)
-        Me.Lout3.MaximumSize = New System.Drawing.Size(111, 21)
-        Me.Lout3.MinimumSize = New System.Drawing.Size(111, 21)
+        Me.Lout3.MaximumSize = New System.Drawing.Size(111, 23)
+        Me.Lout3.MinimumSize = New System.Drawing.Size(111, 23)
         Me.Lout3.Name = "Lout3"
-        Me.Lout3.Size = New System.Drawing.Size(111, 21)
+        Me.Lout3.Size = New System.Drawing.Size(111, 23)
         Me.Lout3.TabIndex = 36
         Me.Lout3.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
         '
