@@ -12,7 +12,6 @@ Public Class Form1Tests
         For Each Open As Form In Application.OpenForms.Cast(Of Form)().ToList()
             Open.Close()
         Next
-        Main.Dispose()
     End Sub
 
     ' Clicks the button and closes each message box that the click raises; returns their titles.
@@ -32,7 +31,7 @@ Public Class Form1Tests
 
     <Fact>
     Public Sub ProgramDescriptionOpensInfoAgainAfterItIsClosed()
-        For Each Time As Integer In {1, 2}
+        For Click As Integer = 1 To 2
             Main.Button1.PerformClick()
             Dim Window As Info = Application.OpenForms.OfType(Of Info)().Single()
             Assert.Equal("Program Description", Window.Text)
