@@ -24,6 +24,7 @@ Public Class Form1
         Call TxtBxChk()
         Diain1.Text = TxtBx
         If Diain1.Text = "" Then Exit Sub
+        If Diain1.Text = 0 Then MsgBox("The coil diameter must be more than zero.", vbExclamation, "Input Error") : Exit Sub
         If win.Text = "" Then MsgBox("There isn't a wire gage input!", vbExclamation, "Input Error") : wout.Text = "" : Exit Sub
         TxtBx = win.Text
         Call TxtBxChk()
@@ -44,6 +45,8 @@ Public Class Form1
 #Region "Wire Gage"
     Private Sub WireGage()
         ' Wire Gage in Diameters (inches)
+        ' W stays Nothing for a gage that is not in the table.
+        W = Nothing
 
         'Wire Gage Range 1 and smaller
         If G = "0" Then W = 0.25
@@ -92,6 +95,7 @@ Public Class Form1
         If G = "40" Then W = 0.0037
         ' This is a string comparison, so "5" to "7" would also land here, but they exit earlier.
         If G > "40" Then MsgBox("Greater than 40 is not a valid Wire gage!", vbExclamation, "Wire Gage Error") : win.Text = "" : G = "" : W = "" : Exit Sub
+        If W Is Nothing Then MsgBox(G & " is not a valid Wire gage!", vbExclamation, "Wire Gage Error") : win.Text = "" : G = "" : W = "" : Exit Sub
         If G = "08" Then G = "8"
         If G = "09" Then G = "9"
     End Sub
@@ -235,7 +239,7 @@ Public Class Form1
 #Region "Text Box Checking"
     ''' <summary>
     ''' Only '.' and the digits 0 to 9 pass, since they are the only characters between "-" and ":"
-    ''' apart from "/". A minus sign or a second "." is not caught here. TxtBx is both input and
+    ''' apart from "/", and the whole text must then read as a number. TxtBx is both input and
     ''' output and is set to "" on rejection.
     ''' </summary>
     Private Sub TxtBxChk()
@@ -266,6 +270,8 @@ Public Class Form1
                 Exit Sub
             End If
         Loop While J <> 0
+        ' A lone "." or a second "." passes the loop above, but is not a number.
+        If Not IsNumeric(TxtBx) Then MsgBox("You must enter a number.", vbOKCancel + vbQuestion + vbCritical, "Input Error") : TxtBx = ""
     End Sub
 #End Region
 

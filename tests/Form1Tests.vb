@@ -50,6 +50,13 @@ Public Class Form1Tests
     End Sub
 
     <Fact>
+    Public Sub CoilDesignRefusesACoilDiameterOfZero()
+        Main.Lin1.Text = "1.5" : Main.Diain1.Text = "0" : Main.win.Text = "22"
+        Assert.Equal({"Input Error"}, ClickThroughMessages(Main.Button2))
+        Assert.Equal("", Main.Tout.Text)
+    End Sub
+
+    <Fact>
     Public Sub ClearAllInputsEmptiesEveryFieldAndGreysTheOutputs()
         Main.Lin1.Text = "1.5" : Main.Diain1.Text = "0.5" : Main.win.Text = "22"
         Main.Button2.PerformClick()
@@ -96,6 +103,7 @@ Public Class Form1Tests
     <InlineData("1a")>
     <InlineData("-1")>
     <InlineData("1/2")>
+    <InlineData(".")>
     Public Sub TxtBxChkRefusesAllButDigitsAndPointAndEmptiesTheBox(Entry As String)
         Main.Diain2.Text = Entry : Main.Lenin.Text = "1" : Main.Tin.Text = "10"
         Assert.Equal({"Input Error"}, ClickThroughMessages(Main.Button4))
@@ -105,6 +113,7 @@ Public Class Form1Tests
     <Theory>
     <InlineData("5")>
     <InlineData("41")>
+    <InlineData("100")>
     Public Sub WireGageOutsideTheTableIsRefusedAndEmptied(Gage As String)
         Main.Lin1.Text = "1.5" : Main.Diain1.Text = "0.5" : Main.win.Text = Gage
         Assert.Equal({"Wire Gage Error"}, ClickThroughMessages(Main.Button2))
