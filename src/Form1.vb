@@ -172,7 +172,7 @@ Public Class Form1
             Lout1.Text = I
             Tout.Text = T
             Lenout.Text = (T * W)
-            Wlenout.Text = (T * (3.1459 * D))
+            Wlenout.Text = (T * (3.14159 * D))
 
         Loop
 
@@ -210,8 +210,8 @@ Public Class Form1
 
     Private Sub Button5_Click() Handles Button5.Click
         ' Calculate Reactance and Inductance
-        ' Reactance in Ohms = L * (6.2918 * Frequency in Mhz)
-        ' Inductance in microhenries = Ohms/(6.2918 * in Mhz frequency)
+        ' Reactance in Ohms = L * (6.28318 * Frequency in Mhz)
+        ' Inductance in microhenries = Ohms/(6.28318 * in Mhz frequency)
 
         If Lin2.Text = "" Then Lin2.Text = 0
         TxtBx = Lin2.Text
@@ -229,9 +229,9 @@ Public Class Form1
         Freqin.Text = TxtBx
         If Freqin.Text = "" Then Exit Sub
         ' MHz times microhenries gives ohms directly, because the 10^6 and 10^-6 cancel.
-        Ohmout.Text = 6.2918 * Freqin.Text * Lin2.Text
+        Ohmout.Text = 6.28318 * Freqin.Text * Lin2.Text
         ' A frequency of 0 passes the check, and this division then yields Infinity or NaN.
-        Lout3.Text = Ohmin.Text / (6.2918 * Freqin.Text)
+        Lout3.Text = Ohmin.Text / (6.28318 * Freqin.Text)
         Ohmout.BackColor = Color.White
         Lout3.BackColor = Color.White
     End Sub

@@ -44,7 +44,7 @@ Public Class Form1Tests
     Public Sub CoilDesignGivesWireTurnsInductanceAndLengths()
         Main.Lin1.Text = "1.5" : Main.Diain1.Text = "0.5" : Main.win.Text = "22"
         Main.Button2.PerformClick()
-        Assert.Equal({"0.0274", "1.62513542795233", "12", "0.3288", "18.8754"},
+        Assert.Equal({"0.0274", "1.62513542795233", "12", "0.3288", "18.84954"},
                      {Main.wout.Text, Main.Lout1.Text, Main.Tout.Text, Main.Lenout.Text, Main.Wlenout.Text})
         Assert.Equal(Color.White, Main.Lout1.BackColor)
     End Sub
@@ -82,8 +82,8 @@ Public Class Form1Tests
     Public Sub ReactanceTurnsInductanceIntoOhmsAndOhmsIntoInductance()
         Main.Lin2.Text = "2" : Main.Freqin.Text = "10"
         Main.Button5.PerformClick()
-        Assert.Equal({"0", "125.836", "0"}, {Main.Ohmin.Text, Main.Ohmout.Text, Main.Lout3.Text})
-        Main.Lin2.Text = "" : Main.Ohmin.Text = "125.836"
+        Assert.Equal({"0", "125.6636", "0"}, {Main.Ohmin.Text, Main.Ohmout.Text, Main.Lout3.Text})
+        Main.Lin2.Text = "" : Main.Ohmin.Text = "125.6636"
         Main.Button5.PerformClick()
         Assert.Equal({"0", "0", "2"}, {Main.Lin2.Text, Main.Ohmout.Text, Main.Lout3.Text})
     End Sub
