@@ -245,7 +245,6 @@ Public Class Form1
     Private Sub TxtBxChk()
         ' Check the inputs for invalid characters
         Dim J As Object
-        Dim I As Object
         Dim K As Object
         J = Len(TxtBx)
         K = 0
@@ -253,9 +252,8 @@ Public Class Form1
         ' and that compares below "-".
         Do
             J = J - 1
-            I = K + 1
             K = K + 1
-            Dim C As Object = Mid(TxtBx, I, 1)
+            Dim C As Object = Mid(TxtBx, K, 1)
             If C <= "-"c Then
                 MsgBox("You must enter a number.", vbOKCancel + vbQuestion + vbCritical, "Input Error")
                 TxtBx = ""
